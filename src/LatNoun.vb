@@ -2,11 +2,6 @@ Imports System.IO
 
 Module LatNoun
 
-        Public Declare Function GetUserName Lib "advapi32.dll" Alias "GetUserNameA" (ByVal lpBuffer As String, ByRef nSize As Int32) As Int32
-
-        Declare Function ReleaseCapture Lib "user32" () As Int32
-        Declare Function GetActiveWindow Lib "user32" () As IntPtr
-
         Public nw As Int16 'no. of words in current file
     Public prevqcount As Int16
     Public voclo As Int16

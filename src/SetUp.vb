@@ -204,7 +204,7 @@ Friend Class SetUp
             If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then fileP = dlg.FileName
         End If
         If fileP <> "" Then
-            fileN = Mid(fileP, InStrRev(fileP, "\") + 1)
+            fileN = Mid(fileP, InStrRev(Replace(fileP, "/", "\"), "\") + 1)
 
             'Read i/p file into ArrayList (a list that cannot have gaps in it)
             vocArrLst = New ArrayList
@@ -489,15 +489,15 @@ Friend Class SetUp
         End If
         For L = 1 To wordsel(0)
             ' The first character of the declension code field must be a digit, or CShort throws.
-            word1 = CShort(Strings.Left(word(L, 2), 1))
-            ItemsSelected = ItemsSelected & "\fs20 " & linecol(0) & word(L, 3)
+            word1 = CShort(Strings.Left(word(wordsel(L), 2), 1))
+            ItemsSelected = ItemsSelected & "\fs20 " & linecol(0) & word(wordsel(L), 3)
             ' Each StemEnd call leaves its form in quest(0), so that form is copied out before the
             ' next call.
-            StemEnd(word1, L, 0, 0, 0)
+            StemEnd(word1, wordsel(L), 0, 0, 0)
             ItemsSelected = ItemsSelected & "\tab" & linecol(1) & quest(0)
-            StemEnd(word1, L, 3, 0, 0)
+            StemEnd(word1, wordsel(L), 3, 0, 0)
             ItemsSelected = ItemsSelected & "\tab" & linecol(2) & quest(0)
-            ld = ConvertDecl(word(L, 2))
+            ld = ConvertDecl(word(wordsel(L), 2))
             ItemsSelected = ItemsSelected & "\tab" & linecol(0) & ld & "\line "
         Next L
     End Function

@@ -1,0 +1,5 @@
+''' <summary>
+''' High-score message with an OK button.
+''' </summary>
+Friend Class MessageHs
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' Information message with an OK button.
+''' </summary>
+Friend Class MessageIs
+End Class

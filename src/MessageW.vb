@@ -1,0 +1,5 @@
+''' <summary>
+''' Warning with an OK button.
+''' </summary>
+Friend Class MessageW
+End Class

@@ -1,0 +1,31 @@
+''' <summary>
+''' Network version: asks for the password for what pwinstruct names (for example " to clear Top
+''' 10") and sets passwordok to whether the text typed is the password. Cancel, Esc or the
+''' window's X (the Cancel DialogResult) leave passwordok False.
+''' </summary>
+Friend Class PasswordEntry
+
+    Private Sub PasswordEntry_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
+        ' A test whose time runs out is not ended while this is open.
+        modalopen = Visible
+        ' The default instance is reused, so each showing starts empty and locked.
+        If Visible Then
+            passwordok = False
+            Prompt.Text = "Enter the password" & pwinstruct
+            PasswordText.Text = ""
+            ActiveControl = PasswordText
+        End If
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OKButton.Click
+        passwordok = PasswordText.Text = password
+        If passwordok Then
+            Close()
+        Else
+            ' A wrong password can be typed again; Cancel gives up.
+            Prompt.Text = "That is not the password." & vbCrLf & "Enter the password" & pwinstruct
+            PasswordText.Text = ""
+            PasswordText.Focus()
+        End If
+    End Sub
+End Class

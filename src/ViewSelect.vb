@@ -1,0 +1,15 @@
+''' <summary>
+''' Shows the list of selected items that ViewSelection_Click in SetUp puts in viewitemsrtf.
+''' </summary>
+Friend Class ViewSelect
+
+    Private Sub ViewSelect_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
+        ' The default instance is hidden, not closed, after ShowDialog, so the text is set again at
+        ' every showing (Load and Shown come only the first time). The \cf colour codes in
+        ' viewitemsrtf index the colour table of rtfheader.
+        If Visible Then
+            ItemsView.Rtf = rtfheader & viewitemsrtf & rtffooter
+            ActiveControl = CloseButton
+        End If
+    End Sub
+End Class
