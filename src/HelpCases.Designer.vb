@@ -19,7 +19,6 @@ Partial Class HelpCases
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
-
     Public WithEvents Heading As System.Windows.Forms.Label
     Public WithEvents CaseNames As System.Windows.Forms.Label
     Public WithEvents CaseUses As System.Windows.Forms.Label
@@ -48,22 +47,24 @@ Partial Class HelpCases
         'CaseNames
         '
         Me.CaseNames.BackColor = System.Drawing.Color.Cyan
-        Me.CaseNames.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CaseNames.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CaseNames.ForeColor = System.Drawing.Color.Red
         Me.CaseNames.Location = New System.Drawing.Point(8, 42)
         Me.CaseNames.Name = "CaseNames"
-        Me.CaseNames.Size = New System.Drawing.Size(96, 104)
+        Me.CaseNames.Padding = New System.Windows.Forms.Padding(0, 5, 0, 0)
+        Me.CaseNames.Size = New System.Drawing.Size(100, 108)
         Me.CaseNames.TabIndex = 1
         Me.CaseNames.Text = "Nominative" & vbCrLf & "Vocative" & vbCrLf & "Accusative" & vbCrLf & "Genitive" & vbCrLf & "Dative" & vbCrLf & "Ablative"
         '
         'CaseUses
         '
         Me.CaseUses.BackColor = System.Drawing.Color.Cyan
-        Me.CaseUses.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CaseUses.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CaseUses.ForeColor = System.Drawing.Color.Blue
-        Me.CaseUses.Location = New System.Drawing.Point(104, 42)
+        Me.CaseUses.Location = New System.Drawing.Point(108, 42)
         Me.CaseUses.Name = "CaseUses"
-        Me.CaseUses.Size = New System.Drawing.Size(448, 104)
+        Me.CaseUses.Padding = New System.Windows.Forms.Padding(0, 5, 0, 0)
+        Me.CaseUses.Size = New System.Drawing.Size(444, 108)
         Me.CaseUses.TabIndex = 2
         Me.CaseUses.Text = "the subject:  puella cantat - the girl sings" & vbCrLf & "the person spoken to:  o puella! - O girl!" & vbCrLf & "the direct object:  puellam video - I see the girl" & vbCrLf & "possession, 'of':  liber puellae - the book of the girl" & vbCrLf & "the indirect object, 'to' or 'for':  puellae do - I give to the girl" & vbCrLf & "'by', 'with' or 'from':  cum puella - with the girl"
         '
@@ -71,9 +72,9 @@ Partial Class HelpCases
         '
         Me.NumberNote.BackColor = System.Drawing.Color.Yellow
         Me.NumberNote.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.NumberNote.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NumberNote.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumberNote.ForeColor = System.Drawing.Color.Blue
-        Me.NumberNote.Location = New System.Drawing.Point(8, 154)
+        Me.NumberNote.Location = New System.Drawing.Point(8, 158)
         Me.NumberNote.Name = "NumberNote"
         Me.NumberNote.Size = New System.Drawing.Size(544, 40)
         Me.NumberNote.TabIndex = 3
@@ -85,7 +86,7 @@ Partial Class HelpCases
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(560, 202)
+        Me.ClientSize = New System.Drawing.Size(560, 206)
         Me.Controls.Add(Me.Heading)
         Me.Controls.Add(Me.CaseNames)
         Me.Controls.Add(Me.CaseUses)

@@ -5,9 +5,10 @@
 Friend Class HelpDecls
 
     Private Sub HelpDecls_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ' Kept above the Setup panel and opened beside it, within the screen.
+        ' Kept above the Setup panel and opened beside its lower half (HelpCases takes the upper),
+        ' within the screen.
         Owner = SetUp
-        Location = New Point(Math.Max(0, Math.Min(SetUp.Right, Screen.PrimaryScreen.WorkingArea.Right - Width)), SetUp.Top)
+        Location = New Point(Math.Max(0, Math.Min(SetUp.Right, Screen.PrimaryScreen.WorkingArea.Right - Width)), SetUp.Top + SetUp.Height \ 2)
     End Sub
 
     Private Sub HelpDecls_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing

@@ -48,7 +48,8 @@ Friend Class MessageBase
 
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         ' Esc closes the message as the window's X does. (No CancelButton is set: Mono gives that
-        ' button the Cancel DialogResult, which closes the window before its Click is seen.)
+        ' button the Cancel DialogResult, and the window then closes before Choice_Click records
+        ' which button it was.)
         If keyData = Keys.Escape Then
             Close()
             Return True
@@ -66,5 +67,7 @@ Friend Class MessageBase
         Dim answer As Short
         answer = Choice(pressed)
         If answer <> 0 Then querychoice = answer
+        ' Set here too: a message opened with Show is disposed on closing, without VisibleChanged.
+        modalopen = False
     End Sub
 End Class

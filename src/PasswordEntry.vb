@@ -19,13 +19,6 @@ Friend Class PasswordEntry
 
     Private Sub OKButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OKButton.Click
         passwordok = PasswordText.Text = password
-        If passwordok Then
-            Close()
-        Else
-            ' A wrong password can be typed again; Cancel gives up.
-            Prompt.Text = "That is not the password." & vbCrLf & "Enter the password" & pwinstruct
-            PasswordText.Text = ""
-            PasswordText.Focus()
-        End If
+        Close()
     End Sub
 End Class
