@@ -319,8 +319,22 @@ Public Class Jobs
                 Assert.Equal(2, Dialogs.Count)
                 Dim pages = preview.GetPreviewPageInfo()
                 Assert.Single(pages)
+                Assert.Equal(18, TextRows(CType(pages(0).Image, Bitmap)))
             End Sub)
     End Sub
+
+    ''' <summary>Counts the rows of text drawn on a page: the bands of lines holding dark pixels.</summary>
+    Private Function TextRows(ByVal page As Bitmap) As Integer
+        Dim inrow As Boolean = False
+        For y = 0 To page.Height - 1
+            Dim dark As Boolean = False
+            For x = 0 To page.Width - 1
+                If page.GetPixel(x, y).GetBrightness() < 0.5 And page.GetPixel(x, y).A > 127 Then dark = True : Exit For
+            Next
+            If dark And Not inrow Then TextRows += 1
+            inrow = dark
+        Next
+    End Function
 
     <Fact>
     Public Sub J16_MusicPlaysWithTheTestsAndAgainAfterItsEndPoint()
