@@ -779,6 +779,11 @@ Module LatNoun
         End If
 
 
+        ' Every path that did not set itsg gets the regular ending, with its code from endcode().
+        If Not itsg Then
+            stem = stem + highlight + ending(D, Nth)
+            casecode = endcode(D, Nth)
+        End If
         If (D = 5) And word(W, 0) = "dom" Then
             casecode = endcode(D, Nth)
 
@@ -787,11 +792,6 @@ Module LatNoun
             If Nth = 8 Then casecode = 256
         End If
 
-        ' Every path that did not set itsg gets the regular ending, with its code from endcode().
-        If Not itsg Then
-            stem = stem + highlight + ending(D, Nth)
-            casecode = endcode(D, Nth)
-        End If
         ' ans2 is the second stem without its "+". The checks below compare the first stem with
         ' ans2 + "is" (code 11 = 1 + 2 + 8) and with ans2 + "es" (code 451 = 1 + 2 + 64 + 128 +
         ' 256).
