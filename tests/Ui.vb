@@ -136,6 +136,7 @@ Friend Module Ui
         Forms.SetUp.UserName3.Text = "Tester"
         Press(Forms.SetUp, "StartTest")
         BeginTest = Choose(testtype + 1, Forms.TestMC, Forms.Test, Forms.TestAll)
+        Assert.True(BeginTest.Visible, "The test did not start: " & String.Join(vbLf, Dialogs))
         Activate(BeginTest)
     End Function
 
