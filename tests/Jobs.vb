@@ -43,6 +43,27 @@ Public Class Jobs
     End Sub
 
     <Fact>
+    Public Sub J2_BehindTheLicenceAFilePickedInTheDialogLoadsWithItsOwnScoreFiles()
+        Dim picked As String = Path.Combine(ProgramDir, "Vocabs", "Picked.txt")
+        File.WriteAllLines(picked, New String() {"* Latin Noun Master Data File", "#4 Four", "puell,,0,4", "domin,,1,4", "rex,reg,3,4", "bell,,2,4", "grad,,5,4", "corn,,6,4", "r,,7,4"})
+        Try
+            Run(Sub()
+                    Start()
+                    userstatus = 1
+                    Dialogs.Clear()
+                    Answers.Enqueue(picked & "|Open")
+                    Press(Forms.SetUp, "LoadFile")
+                    userstatus = 0
+                    Assert.Equal("Picked", Forms.SetUp.FileVLoaded2.Text)
+                    Assert.Equal(7, P)
+                    Assert.EndsWith("\HiScores\H1_Picked.txt", highf1)
+                End Sub)
+        Finally
+            File.Delete(picked)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J3_NounListsAreCheckedRewrittenAndPicked()
         Run(Sub()
                 Start()

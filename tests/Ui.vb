@@ -10,7 +10,7 @@ Friend Module Ui
     Friend Dialogs As New List(Of String)
     ''' <summary>
     ''' The buttons to press in the next modal windows, in order ("OK" when none is left); "text|OK"
-    ''' first types the text into the window's text box.
+    ''' first types the text into the window's text box (or the file dialog's file name box).
     ''' </summary>
     Friend Answers As New Queue(Of String)
     ''' <summary>The modal windows answered that have not closed yet.</summary>
@@ -54,7 +54,7 @@ Friend Module Ui
             Dim answer() As String = Split(If(Answers.Count > 0, Answers.Dequeue(), "OK"), "|")
             Dim pressed As Boolean = False
             For Each c As Control In AllControls(f)
-                If TypeOf c Is TextBox And answer.Length = 2 Then c.Text = answer(0)
+                If answer.Length = 2 And (TypeOf c Is TextBox Or (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)) Then c.Text = answer(0)
             Next
             For Each c As Control In AllControls(f)
                 If TypeOf c Is Button And c.Text = answer(answer.Length - 1) And c.Visible And Not pressed Then
