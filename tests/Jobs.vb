@@ -24,6 +24,7 @@ Public Class Jobs
         Finally
             File.SetLastWriteTime(exe, built)
             wronglicence = False
+            CheckLicence.Check()
         End Try
     End Sub
 
@@ -241,10 +242,7 @@ Public Class Jobs
     <Fact>
     Public Sub J11_ATimedTestEndsWhenTheTimeRunsOut()
         Run(Sub()
-                Start()
-                Forms.SetUp._TimeSel_1.Checked = True
-                Dim mc As LatinNoun.TestMC = BeginTest(0)
-                Forms.SetUp._TimeSel_0.Checked = True
+                Dim mc As LatinNoun.TestMC = BeginTest(0, "_TimeSel_1")
                 Assert.Equal("80", mc.TimeLeft2.Text)
                 CallPrivate(mc, "Timer1_Tick", Nothing, EventArgs.Empty)
                 Assert.Equal("79", mc.TimeLeft2.Text)
@@ -363,9 +361,7 @@ Public Class Jobs
         File.WriteAllLines(points, New String() {"100", "400"})
         Try
             Run(Sub()
-                    Start()
-                    Press(Forms.SetUp, "MusicOn")
-                    Dim mc As Form = BeginTest(0)
+                    Dim mc As Form = BeginTest(0, "MusicOn")
                     Assert.True(midiplaying)
                     Assert.EndsWith("midi00.mid", midiplayed)
                     Assert.Equal("400", midiendpoint)
@@ -385,7 +381,6 @@ Public Class Jobs
                     Press(Forms.TestMC, "Quit")
                     Activate(Forms.SetUp)
                     Assert.False(midiplaying)
-                    Press(Forms.SetUp, "MusicOn")
                 End Sub)
         Finally
             File.Delete(points)

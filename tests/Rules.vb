@@ -84,10 +84,11 @@ Public Class Rules
     Public Sub ShowScoreWeighsTheTotalByTheTestsOptions(ByVal test As Short, ByVal number As Short, ByVal paradigms As Short, ByVal total As Double)
         Run(Sub()
                 Start()
+                Dim decls As Short = numdeclsel, cases As Short = numcasesel
                 nw = 20 : testopt = test : numbopt = number : paraopt = paradigms
                 numdeclsel = 2 : numcasesel = 3 : seconds = 120
                 ShowScore(0, 8, 10, Forms.TestMC)
-                testopt = 0 : numbopt = 2 : paraopt = 0
+                testopt = 0 : numbopt = 2 : paraopt = 0 : numdeclsel = decls : numcasesel = cases
                 Assert.Equal(total, totalscore)
                 Assert.Equal(CStr(total), Forms.TestMC.Controls.Find("Total2", True)(0).Text)
             End Sub)
@@ -235,6 +236,7 @@ Public Class Rules
         Finally
             File.SetLastWriteTime(exe, built)
             wronglicence = False
+            CheckLicence.Check()
         End Try
     End Sub
 

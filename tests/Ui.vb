@@ -112,7 +112,15 @@ Friend Module Ui
             CheckLicence.Check()
             Forms.SetUp.Show()
         End If
+        userstatus = 0
         Activate(Forms.SetUp)
+        ' The Setup choices as they start, so that no test depends on the one before it.
+        For Each choice In New String() {"_TestSel_0", "_NumbSel_2", "_TimeSel_0", "_NumQSel_0"}
+            CType(Forms.SetUp.Controls.Find(choice, True)(0), RadioButton).Checked = True
+        Next
+        For Each box In New String() {"_CaseSel_0", "_CaseSel_1", "_CaseSel_2", "_CaseSel_3", "_CaseSel_4", "_CaseSel_5", "_DeclSel_0", "_DeclSel_1", "_DeclSel_3", "SoundOn", "HighlightOn", "MusicOn"}
+            If CType(Forms.SetUp.Controls.Find(box, True)(0), CheckBox).Checked = (box = "MusicOn") Then Press(Forms.SetUp, box)
+        Next
     End Sub
 
     ''' <summary>Loads noun file lines as Load Noun File does once the file is read.</summary>
@@ -128,12 +136,14 @@ Friend Module Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Loads the demo list, then starts a test of the given type (0 list, 1 type, 2 possible).</summary>
-    Friend Function BeginTest(ByVal testtype As Short) As Form
+    ''' <summary>Loads the demo list, then starts a test of the given type (0 list, 1 type, 2 possible), with one more Setup choice clicked.</summary>
+    Friend Function BeginTest(ByVal testtype As Short, Optional ByVal choice As String = "") As Form
         Start()
+        If choice <> "" Then Press(Forms.SetUp, choice)
         Press(Forms.SetUp, "LoadFile")
         CType(Forms.SetUp.Controls.Find("_TestSel_" & testtype, True)(0), RadioButton).Checked = True
         Forms.SetUp.UserName3.Text = "Tester"
+        Dialogs.Clear()
         Press(Forms.SetUp, "StartTest")
         BeginTest = Choose(testtype + 1, Forms.TestMC, Forms.Test, Forms.TestAll)
         Assert.True(BeginTest.Visible, "The test did not start: " & String.Join(vbLf, Dialogs))
