@@ -82,6 +82,12 @@ Public Class Jobs
                 Forms.SetUp.VocabSel.Text = "1"
                 Forms.SetUp.ContentList.SelectedIndex = 2
                 Assert.Equal("1,3", Forms.SetUp.VocabSel.Text)
+                userstatus = 1
+                Forms.SetUp.ParaSel.Enabled = True
+                Press(Forms.SetUp, "ParaSel")
+                Assert.Equal(1, paraopt)
+                Press(Forms.SetUp, "ParaSel")
+                Assert.Equal(0, paraopt)
             End Sub)
     End Sub
 
