@@ -29,6 +29,6 @@ Module SoundPlayer
     ''' played again from its start point.
     ''' </summary>
     Public Sub CheckMidi(ByVal file As String, ByVal startpoint As String, ByVal endpoint As String)
-        If midiplaying And Not device.IsPlaying Then PlayMidi(file, startpoint, endpoint)
+        If midiplaying AndAlso Not device.IsPlaying Then PlayMidi(file, startpoint, endpoint)
     End Sub
 End Module

@@ -351,6 +351,7 @@ Public Class Jobs
     ''' <summary>Counts the rows of text drawn on a page: the bands of lines holding dark pixels.</summary>
     Private Function TextRows(ByVal page As Bitmap) As Integer
         Dim inrow As Boolean = False
+        TextRows = 0
         For y = 0 To page.Height - 1
             Dim dark As Boolean = False
             For x = 0 To page.Width - 1

@@ -245,15 +245,17 @@ Public Class Rules
         Dim points As String = Path.Combine(ProgramDir, "Files", "Midi", "midi00.txt")
         File.WriteAllLines(points, New String() {"0", "0"})
         Try
-            nomusic = False
-            LoadPlayMidi()
-            Assert.Equal("", midistartpoint)
-            Assert.Equal("", midiendpoint)
-            Assert.True(midiplaying)
-            StopMidi()
-            Assert.False(midiplaying)
+            Run(Sub()
+                    nomusic = False
+                    LoadPlayMidi()
+                    Assert.Equal("", midistartpoint)
+                    Assert.Equal("", midiendpoint)
+                    Assert.True(midiplaying)
+                    StopMidi()
+                    Assert.False(midiplaying)
+                    nomusic = True
+                End Sub)
         Finally
-            nomusic = True
             File.Delete(points)
         End Try
     End Sub
