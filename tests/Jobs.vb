@@ -376,6 +376,8 @@ Public Class Jobs
                     Assert.False(midiplaying)
                     CallPrivate(mc, "TestMC_KeyDown", mc, New KeyEventArgs(Keys.F3))
                     Assert.True(midiplaying)
+                    ' The test ticks the half-second timer itself below.
+                    Forms.TestMC.Timer2.Enabled = False
                 End Sub)
             Thread.Sleep(400)
             Run(Sub()
