@@ -46,17 +46,6 @@ Friend Class MessageBase
         ClientSize = New Size(ClientSize.Width, Choice1.Bottom + 10)
     End Sub
 
-    Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
-        ' Esc closes the message as the window's X does. (No CancelButton is set: Mono gives that
-        ' button the Cancel DialogResult, and the window then closes before Choice_Click records
-        ' which button it was.)
-        If keyData = Keys.Escape Then
-            Close()
-            Return True
-        End If
-        Return MyBase.ProcessDialogKey(keyData)
-    End Function
-
     Private Sub Choice_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Choice1.Click, Choice2.Click, Choice3.Click
         ' The digit at the end of the button's name is its number.
         pressed = CShort(Strings.Right(DirectCast(sender, Control).Name, 1))
