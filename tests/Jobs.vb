@@ -376,8 +376,10 @@ Public Class Jobs
                     Assert.False(midiplaying)
                     CallPrivate(mc, "TestMC_KeyDown", mc, New KeyEventArgs(Keys.F3))
                     Assert.True(midiplaying)
-                    ' The test ticks the half-second timer itself below.
+                    ' The test ticks the half-second timer itself below; no test form's timer may do it first.
                     Forms.TestMC.Timer2.Enabled = False
+                    Forms.Test.Timer2.Enabled = False
+                    Forms.TestAll.Timer2.Enabled = False
                 End Sub)
             Thread.Sleep(400)
             Run(Sub()
