@@ -435,6 +435,24 @@ Public Class Jobs
     End Sub
 
     <Fact>
+    Public Sub J20_EachWindowsHelpTopicIsInTheHelpFileBesideTheProgram()
+        Run(Sub()
+                For n As Short = -1 To 2
+                    Dim f As Form = Forms.SetUp
+                    If n < 0 Then Start() Else f = BeginTest(n)
+                    Dim help As HelpProvider = f.GetType().GetProperty("HelpProvider1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                    Dim page As String = help.GetHelpKeyword(f).Split("#"c)(0)
+                    Assert.Equal(ProgramDir & "\Files\LatinNoun.chm", help.HelpNamespace)
+                    Assert.Contains(page, Text.Encoding.ASCII.GetString(File.ReadAllBytes(help.HelpNamespace)))
+                    If n < 0 Then Continue For
+                    Press(f, If(n = 0, "_AnsMC_0", "OK"))
+                    Answers.Enqueue("Setup")
+                    Press(f, "Quit")
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J21_QuitAsksAndQuitsOnlyOnYes()
         Run(Sub()
                 Start()
