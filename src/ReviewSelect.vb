@@ -5,11 +5,10 @@
 ''' </summary>
 Friend Class ReviewSelect
 
-    Private Sub ReviewSelect_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.VisibleChanged
+    Protected Overrides Function ItemsRtf() As String
         Dim L, W, D, X As Short
         Dim nom, rtf As String
         ' Rebuilt at every showing, as the selection may have changed since the last.
-        If Not Visible Then Exit Sub
         WordSelInit()
         rtf = "\fs28\cf9 " & highheader & "\line\b0\fs20\cf1 Items selected :  " & wordsel(0) & "\par "
         ' Left aligned from here, with tab stops (in twips) for the singular and plural columns.
@@ -35,7 +34,6 @@ Friend Class ReviewSelect
                 rtf = rtf & "\cf1\tab\cf11 " & quest(0) & "\par "
             Next X
         Next L
-        ItemsView.Rtf = rtfheader & rtf & rtffooter
-        ActiveControl = CloseButton
-    End Sub
+        Return rtf
+    End Function
 End Class
