@@ -233,8 +233,8 @@ Friend Class SetUp
             End Try
             ProcessVocab(vocArrLst)
         End If
-        ' After a failed load the label shows "(None)".
-        If usererr Then fileN = ""
+        ' After a failed load the label shows "(None)" and no file counts as loaded.
+        If usererr Then fileN = "" : fileP = ""
         ' Strips the four-character ".txt" extension for display.
         If fileN <> "" Then FileVLoaded2.Text = Strings.Left(fileN, Len(fileN) - 4) Else FileVLoaded2.Text = "(None)"
     End Sub
@@ -254,11 +254,13 @@ Friend Class SetUp
             My.Computer.Audio.Stop()
             My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK09, AudioPlayMode.Background)
         End If
-        ' Clears the tables of any earlier file so its items and list names do not carry into this
-        ' one.
+        ' Clears the tables of any earlier file so its items, list names and range of lists do not
+        ' carry into this one.
         Array.Clear(word, 0, word.Length)
         Array.Clear(vocsize, 0, vocsize.Length)
         Array.Clear(contents, 0, contents.Length)
+        voclo = 0
+        vochi = 0
         P = 0
         L = 0
         linemax = 1000
@@ -277,6 +279,7 @@ Friend Class SetUp
             tmpstr = "This is not a Latin Noun Master noun list file."
             MessageEs.UserMInfo.Text = tmpstr
             MessageEs.ShowDialog(Me)
+            usererr = True
             Exit Sub
         End If
         Do Until L >= vocArrLst.Count Or usererr Or P >= linemax
@@ -503,6 +506,8 @@ Friend Class SetUp
     End Function
     Private Sub ContentList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ContentList.SelectedIndexChanged
         Dim offset As String = "", vselec As String
+        ' Clearing the list on a new load raises this event with nothing selected.
+        If ContentList.SelectedIndex < 0 Then Exit Sub
         If Not nosound Then
             My.Computer.Audio.Stop()
             My.Computer.Audio.Play(My.Resources.SOUNDS_CLICK05, AudioPlayMode.Background)

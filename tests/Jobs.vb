@@ -82,6 +82,12 @@ Public Class Jobs
                 Forms.SetUp.VocabSel.Text = "1"
                 Forms.SetUp.ContentList.SelectedIndex = 2
                 Assert.Equal("1,3", Forms.SetUp.VocabSel.Text)
+                ' Another file's range of lists replaces this one's, so list 1 is refused in it.
+                LoadNouns("Two Lists.txt", "* Latin Noun Master Data File", "#2 Two", "domin,,1,2", "#3 Three", "rex,reg,3,3")
+                Dialogs.Clear()
+                Forms.SetUp.VocabSel.Text = "1"
+                CallPrivate(keys, "VocabSel_KeyPress", Forms.SetUp.VocabSel, New KeyPressEventArgs(Chr(13)))
+                Assert.Contains("does not make sense", Dialogs(0))
                 userstatus = 1
                 Forms.SetUp.ParaSel.Enabled = True
                 Press(Forms.SetUp, "ParaSel")
