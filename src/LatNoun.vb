@@ -578,12 +578,12 @@ Module LatNoun
             V0 = items(0)
             items(0) = items(V0)
             items(V0) = V0
-            arrayLen = V0 - 1
+            arrayLen = V0
         End If
         Do While arrayLen > 1
             arrayLen = arrayLen - 1
-            ' Random.Next(n) returns 0 to n-1, so tmpIndex stays below arrayLen - 1.
-            tmpIndex = rnd.Next(arrayLen - 1)
+            ' Random.Next(n) returns 0 to n-1, so tmpIndex runs from 0 to arrayLen itself.
+            tmpIndex = rnd.Next(arrayLen + 1)
             tmp = items(tmpIndex)
             items(tmpIndex) = items(arrayLen)
             items(arrayLen) = tmp
@@ -996,14 +996,15 @@ Module LatNoun
         Dim A As Int16
         Dim inputstring As String
         Dim temp As StreamReader
-        ' Retries the open while it fails with a VB file or path error (52-76); DoEvents keeps the
-        ' window responsive. Any other error shows the message and ends the program.
+        ' Retries the open while the file is in use elsewhere (error 57, a sharing violation);
+        ' DoEvents keeps the window responsive. Any other error, such as a missing HiScores folder
+        ' (76), shows the message and ends the program.
         Do
             On Error Resume Next
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             temp = New StreamReader(highf1)
-        Loop While Err.Number >= 52 And Err.Number <= 76
+        Loop While Err.Number = 57
         Cursor.Current = Cursors.Default
         If Err.Number <> 0 Then
             MessageE.UserMInfo.Text = "Error " + CStr(Err.Number) + " : " + ErrorToString(Err.Number) + crasherror
@@ -1050,7 +1051,7 @@ Module LatNoun
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             temp = New StreamReader(highf2)
-        Loop While Err.Number >= 52 And Err.Number <= 76
+        Loop While Err.Number = 57
         Cursor.Current = Cursors.Default
         If Err.Number <> 0 Then
             MessageE.UserMInfo.Text = "Error " + CStr(Err.Number) + " : " + ErrorToString(Err.Number) + crasherror
@@ -1104,7 +1105,7 @@ Module LatNoun
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             temp = New StreamWriter(highf1)
-        Loop While Err.Number >= 52 And Err.Number <= 76
+        Loop While Err.Number = 57
         Cursor.Current = Cursors.Default
         If Err.Number <> 0 Then
             MessageE.UserMInfo.Text = "Error " + CStr(Err.Number) + " : " + ErrorToString(Err.Number) + crasherror
@@ -1142,7 +1143,7 @@ Module LatNoun
             Application.DoEvents()
             Cursor.Current = Cursors.AppStarting
             temp = New StreamWriter(highf2)
-        Loop While Err.Number >= 52 And Err.Number <= 76
+        Loop While Err.Number = 57
         Cursor.Current = Cursors.Default
         If Err.Number <> 0 Then
             MessageE.UserMInfo.Text = "Error " + CStr(Err.Number) + " : " + ErrorToString(Err.Number) + crasherror
@@ -1283,7 +1284,7 @@ Module LatNoun
                 Application.DoEvents()
                 Cursor.Current = Cursors.AppStarting
                 temp = New StreamWriter(highf1)
-            Loop While Err.Number >= 52 And Err.Number <= 76
+            Loop While Err.Number = 57
             Cursor.Current = Cursors.Default
             If Err.Number <> 0 Then
                 MessageE.UserMInfo.Text = "Error " + CStr(Err.Number) + " : " + ErrorToString(Err.Number) + crasherror
@@ -1355,7 +1356,7 @@ Module LatNoun
                 Application.DoEvents()
                 Cursor.Current = Cursors.AppStarting
                 temp = New StreamWriter(highf2)
-            Loop While Err.Number >= 52 And Err.Number <= 76
+            Loop While Err.Number = 57
             Cursor.Current = Cursors.Default
             If Err.Number <> 0 Then
                 MessageE.UserMInfo.Text = "Error " + CStr(Err.Number) + " : " + ErrorToString(Err.Number) + crasherror

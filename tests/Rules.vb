@@ -241,6 +241,20 @@ Public Class Rules
     End Sub
 
     <Fact>
+    Public Sub ShuffleNumArrayCanGiveEveryOrder()
+        Dim orders As New HashSet(Of String), kept As New HashSet(Of String)
+        For i = 1 To 200
+            orders.Add(String.Join(",", CType(ShuffleNumArray(New Short() {1, 2, 3}, False), Short())))
+            ' With X, slot 0 holds the count of used slots, 1 to 3 here, and slot 4 is unused.
+            kept.Add(String.Join(",", CType(ShuffleNumArray(New Short() {3, 7, 8, 9, 0}, True), Short())))
+            Thread.Sleep(2)
+        Next
+        Assert.Equal(6, orders.Count)
+        Assert.Equal(6, kept.Count)
+        Assert.All(kept, Sub(order) Assert.Matches("^3,[789],[789],[789],0$", order))
+    End Sub
+
+    <Fact>
     Public Sub MusicPointsBeforeTheStartOrNotAfterItAreDropped()
         Dim points As String = Path.Combine(ProgramDir, "Files", "Midi", "midi00.txt")
         File.WriteAllLines(points, New String() {"0", "0"})
