@@ -143,6 +143,7 @@ Friend Class HighScore
 				End If
 			Finally
 				streamToPrint.Close()
+				printFontR.Dispose() : printFontB.Dispose()
 			End Try
 		Catch ex As Exception
 			myMess = "A printing error has occurred;" & CR & "(" & Err.Number & " : " & VB.ErrorToString(Err.Number) & ")" & CR & CR & "Please close this message box to continue."
@@ -179,7 +180,7 @@ Friend Class HighScore
             End If
             ' A line of Nothing means end of file. Setting result then ends the job after this
             ' page.
-            If line Is Nothing Or InStr(line, " Latin Noun Master ") And InStr(line, " 0/0") And (count >= 21) Then
+            If line Is Nothing Or InStr(line, " Latin Noun Master ") > 0 And InStr(line, " 0/0") > 0 And (count >= 21) Then
                 result = True
                 Exit While
             End If
