@@ -486,8 +486,7 @@ Module LatNoun
 
         MessageQs.UserMInfo.Text = "Do you really want to quit?"
         MessageQs.ShowDialog(Parent)
-        ' 6 is the Yes result of the query dialog.
-        If querychoice = 6 Then
+        If querychoice = DialogResult.Yes Then
             SoundPlayer.StopMidi()
             QuitApp = True
         End If
@@ -535,16 +534,16 @@ Module LatNoun
 
             MessageQc.UserMInfo.Text = A + B + C
             MessageQc.ShowDialog(Parent)
-            ' 2 continues the test. Any other choice saves the high scores first; then 7 ends the
-            ' program and 6 returns to SetUp.
-            If querychoice = 2 Then
+            ' Continue (Cancel) goes on with the test. Any other choice saves the high scores first;
+            ' then Quit (No) ends the program and Setup (Yes) returns to SetUp.
+            If querychoice = DialogResult.Cancel Then
                 If N = 0 Then Test.OK.Focus()
             Else
                 'End the test and update high scores table
                 UpdateHighScores(N)
                 SoundPlayer.StopMidi()
-                If querychoice = 7 Then End
-                If querychoice = 6 Then
+                If querychoice = DialogResult.No Then End
+                If querychoice = DialogResult.Yes Then
                     '1. Parent screen to initial setting (scores = 0)
                     '2. Close parent Form
                     '3. Show SetUp Form
@@ -603,22 +602,22 @@ Module LatNoun
         'wordsel(0) is actually no. of items in wordsel()
         'wordsel(1-n) are those words in the array that are going to be used
 
-        Dim J, W, smallestpossibendex As Int16
+        Dim J, W, count As Int16
 
         ' Clearing leaves unused slots at 0, so entries from an earlier, longer selection cannot
         ' remain.
         Array.Clear(wordsel, 0, wordsel.Length)
-        smallestpossibendex = 0
+        count = 0
         For W = 1 To P
             J = Val(word(W, 3))
             ' vocsize(J, 1) = 1 marks list J, read from word column 3, as selected. For example, P
             ' = 5 with only words 2 and 4 in selected lists gives wordsel = {2, 2, 4, 0, ...}.
             If vocsize(J, 1) = 1 Then
-                smallestpossibendex = smallestpossibendex + 1
-                wordsel(smallestpossibendex) = W
+                count = count + 1
+                wordsel(count) = W
             End If
         Next W
-        wordsel(0) = smallestpossibendex   'no of items in wordsel()
+        wordsel(0) = count   'no of items in wordsel()
 
     End Sub
 
@@ -674,7 +673,7 @@ Module LatNoun
         'N = 0 also sets answercode
 
         Dim Nth As Int16
-        Dim itsg As Boolean
+        Dim special As Boolean
         Dim ans2, stem As String
         Dim highlight As String = ""
         Dim newfont As String = ""
@@ -723,44 +722,44 @@ Module LatNoun
             If Nth = 9 Or (D = 4 And (Nth = 6 Or Nth = 7 Or Nth = 8)) Then stem = stem + newfont + "i"
         End If
 
-        ' These special forms set itsg, so the regular ending below is not added. casecode sums
+        ' Each special form below sets special, so the regular ending is not added. casecode sums
         ' the table bits: 3072 = 1024 + 2048, dative and ablative plural sharing one form.
         If (D = 0 And (Nth = 10 Or Nth = 11)) _
         And (stem = "de" Or stem = "fili") Then
             stem = stem + highlight + "abus"
             casecode = 3072
-            itsg = True
+            special = True
         End If
         If D = 1 And (Nth = 6 Or Nth = 7) And stem = "de" Then
             stem = "d" + highlight + "i"
             ' 192 = 64 + 128, nominative and vocative plural.
             casecode = 192
-            itsg = True
+            special = True
         End If
 
         If D = 1 And (Nth = 10 Or Nth = 11) And stem = "de" Then
             stem = "d" + highlight + "is"
             casecode = 3072
-            itsg = True
+            special = True
         End If
 
         If D = 1 And Nth = 1 And stem = "de" Then
             stem = "de" + highlight + "us"
             ' 3 = 1 + 2, meaning nominative and vocative singular are the same form.
             casecode = 3
-            itsg = True
+            special = True
         End If
         ' With a second stem in this declension, nominative and vocative singular are word(W, 0)
         ' itself, with no ending added.
         If D = 1 And (Nth = 0 Or Nth = 1) And word(W, 1) <> "" Then
             casecode = 3
-            itsg = True
+            special = True
         End If
 
         'vocative forms for -ius nouns
         If D = 1 And Nth = 1 And Microsoft.VisualBasic.Right(word(W, 0), 1) = "i" Then
             casecode = 2
-            itsg = True
+            special = True
         End If
 
 
@@ -768,19 +767,19 @@ Module LatNoun
             stem = "ign" + highlight + "i"
             ' 48 = 16 + 32, dative and ablative singular.
             casecode = 48
-            itsg = True
+            special = True
 
         End If
         'dom words have unique endings - these are handled by the array "ending" too
         If D = 5 And (Nth = 5 Or Nth = 8 Or Nth = 9) And stem = "dom" Then
             ' Endings for these forms are taken from row 1 of ending(), not row 5.
             stem = stem + highlight + ending(1, Nth)
-            itsg = True
+            special = True
         End If
 
 
-        ' Every path that did not set itsg gets the regular ending, with its code from endcode().
-        If Not itsg Then
+        ' Every path that did not set special gets the regular ending, with its code from endcode().
+        If Not special Then
             stem = stem + highlight + ending(D, Nth)
             casecode = endcode(D, Nth)
         End If
@@ -1175,11 +1174,11 @@ Module LatNoun
         'put next best (if amongst Top10 (or Top250))
         Dim i As Int16
         Dim j, k As Int16
-        Dim inputstring, number, score2, comment, levelabbrev, noputemp, hello, highlight As String
+        Dim inputstring, number, score2, comment, levelabbrev, options, chosen, timeabbrev As String
         Dim temp As StreamWriter
         Dim higher, move, itsok As Boolean
 
-        Dim moststrict As Int16
+        Dim place As Int16
 
         Dim Parent As Form
         Parent = Test
@@ -1208,15 +1207,15 @@ Module LatNoun
         End If
 
         'time option: "u", "e" or "h"
-        highlight = "u"
+        timeabbrev = "u"
         If timeopt >= 1 Then
-            highlight = "e"
-            If timeopt = 2 Then highlight = "h"
+            timeabbrev = "e"
+            If timeopt = 2 Then timeabbrev = "h"
         End If
 
         'format num items, cases & declensions in same col
         number = Trim(Str(nw))
-        hello = caseschosen() + " " + declschosen()
+        chosen = caseschosen() + " " + declschosen()
         If paraopt = 1 Then
             ' In paradigm mode, the count is the number of declension letters before the first
             ' padding space. For example, "13" gives 2.
@@ -1228,7 +1227,7 @@ Module LatNoun
             End If
 
         End If
-        noputemp = levelabbrev + highlight + " " + hello + Space(5 - Len(number)) + number
+        options = levelabbrev + timeabbrev + " " + chosen + Space(5 - Len(number)) + number
 
         itsok = False
         'reset the highlighting of the previous latest entry
@@ -1255,7 +1254,7 @@ Module LatNoun
                     MessageHs.UserMInfo.Text = comment
                     MessageHs.ShowDialog(Parent)
                 Else
-                    moststrict = i
+                    place = i
                     higher = True
                     itsok = True
                 End If
@@ -1264,19 +1263,19 @@ Module LatNoun
         Next i
 
         If higher = True Then
-            'shift down from moststrict
-            For k = 9 To (moststrict - CInt((moststrict = 0))) Step -1
+            'shift down from place
+            For k = 9 To (place - CInt((place = 0))) Step -1
                 For j = 0 To 4
                     top10(k, j) = top10(k - 1, j)
                 Next j
             Next k
-            top10(moststrict, 0) = Trim(nameofuser)
-            top10(moststrict, 1) = String.Format("{0:HH:mm}", TimeOfDay) + "  " + _
+            top10(place, 0) = Trim(nameofuser)
+            top10(place, 1) = String.Format("{0:HH:mm}", TimeOfDay) + "  " + _
                                         String.Format("{0:dd-MM-yy}", Today)
-            top10(moststrict, 2) = Trim(Str(totalscore))
-            top10(moststrict, 3) = score2
-            top10(moststrict, 4) = noputemp
-            top10(moststrict, 5) = "1"
+            top10(place, 2) = Trim(Str(totalscore))
+            top10(place, 3) = score2
+            top10(place, 4) = options
+            top10(place, 5) = "1"
 
             'now write top10 to file (basically same as routine above)
             Do
@@ -1329,7 +1328,7 @@ Module LatNoun
                         MessageHs.ShowDialog(Parent)
                     End If
                 Else
-                    moststrict = i
+                    place = i
                     higher = True
                 End If
                 Exit For
@@ -1337,18 +1336,18 @@ Module LatNoun
         Next i
 
         If higher = True Then
-            'shift down from moststrict
-            For j = 249 To (moststrict - CInt((moststrict = 0))) Step -1
+            'shift down from place
+            For j = 249 To (place - CInt((place = 0))) Step -1
                 ' Each row keeps its own rank prefix and takes the rest from the row above.
                 number = Trim(Str(Val(Left(top250(j), 3))))
                 top250(j) = Space(3 - Len(number)) + number + Mid(top250(j - 1), 4)
             Next j
-            number = Trim(Str(moststrict + 1))
-            top250(moststrict) = Space(3 - Len(number)) + number + "  " + nameofuser + _
+            number = Trim(Str(place + 1))
+            top250(place) = Space(3 - Len(number)) + number + "  " + nameofuser + _
                         Space(22 - Len(nameofuser)) + String.Format("{0:HH:mm}", TimeOfDay) + _
                      "  " + String.Format("{0:dd-MM-yy}", Today) + _
                     Space(15 - Len(Trim(Str(totalscore)))) + Trim(Str(totalscore)) + _
-                    Space(11 - Len(score2)) + score2 + "   " + noputemp
+                    Space(11 - Len(score2)) + score2 + "   " + options
 
             'then write to file
             Do

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Warning that asks Yes / No, answered as MessageQs: querychoice is 6 for Yes and 7 for No.
+''' Warning that asks Yes / No. Its one caller, FileError's warning, does not read the answer.
 ''' </summary>
 Friend Class MessageWq
 End Class
