@@ -246,8 +246,8 @@ Friend Class SetUp
     ''' error or after linemax items.
     ''' </summary>
     Private Sub ProcessVocab(vocArrLst As ArrayList)
-        Dim inline As String, line2, linemax As Short, ctlevel As Short
-        Dim importcontents, [imports], N As Short
+        Dim inline As String, line2, linemax As Short, listno As Short
+        Dim position, decl, N As Short
         Dim M As String
 
         If Not nosound Then
@@ -275,9 +275,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "This is not a Latin Noun Master noun list file."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "This is not a Latin Noun Master noun list file."
             MessageEs.ShowDialog(Me)
             usererr = True
             Exit Sub
@@ -297,8 +295,8 @@ Friend Class SetUp
                 ' A header needs at least one character of number before its first space; "#12
                 ' Nouns" gives line2 = 3 and the number "12".
                 If line2 < 2 Then FileError(word(P, 0), L, 7) : Exit Do
-                ctlevel = Val(Strings.Left(inline, line2 - 1))
-                If ctlevel < 1 Or ctlevel > 100 Then
+                listno = Val(Strings.Left(inline, line2 - 1))
+                If listno < 1 Or listno > 100 Then
                     FileError(word(P, 0), L, 7)
                     Exit Do
                 End If
@@ -306,7 +304,7 @@ Friend Class SetUp
                 ' ContentList orders by number ("    7" sorts before "  12").
                 ' ContentList_SelectedIndexChanged can then read the number back from the first
                 ' five characters. For list 7 this gives "    7   " followed by the description.
-                contents(ctlevel) = New String(" ", 2 * (3 - Len(Trim(Str(ctlevel))))) & Trim(Str(ctlevel)) & "   " & Trim(Mid(inline, line2 + 1))
+                contents(listno) = New String(" ", 2 * (3 - Len(Trim(Str(listno))))) & Trim(Str(listno)) & "   " & Trim(Mid(inline, line2 + 1))
             Else
                 ' P is raised before the fields are read, so word(0, *) stays empty and word(P -
                 ' 1, 0) names the previous item in error messages.
@@ -332,9 +330,9 @@ Friend Class SetUp
                     FileError(word(P - 1, 0), L, 3) : Exit Do
                 End If
                 'Test for a valid noun list number
-                ctlevel = Val(word(P, 3))
+                listno = Val(word(P, 3))
                 ' Val gives 0 for text that is not a number.
-                If ctlevel < 0 Or ctlevel > 100 Or word(P, 3) = "" Then
+                If listno < 0 Or listno > 100 Or word(P, 3) = "" Then
                     FileError(word(P - 1, 0), L, 4)
                     Exit Do
                 End If
@@ -342,12 +340,12 @@ Friend Class SetUp
                 'Compile vocabulary list
                 If Not usererr Then
                     'Compile sizes
-                    vocsize(ctlevel, 0) += 1
+                    vocsize(listno, 0) += 1
 
                     ' A voclo of 0 is taken as not yet set, so the first nonzero list number
                     ' starts the range.
-                    If ctlevel < voclo Or voclo = 0 Then voclo = ctlevel
-                    If ctlevel > vochi Then vochi = ctlevel
+                    If listno < voclo Or voclo = 0 Then voclo = listno
+                    If listno > vochi Then vochi = listno
                 End If
             End If
 
@@ -396,31 +394,29 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "'Latin Noun Master' can not start without a valid noun list file."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "'Latin Noun Master' can not start without a valid noun list file."
             MessageEs.ShowDialog(Me)
         Else
             'Compile endings
-            For [imports] = 0 To 7
+            For decl = 0 To 7
                 ' Each of the eight resource strings must hold at least twelve comma-terminated
                 ' values. Without the comma, InStr gives 0 and Strings.Left gets a length of -1
                 ' and throws.
-                M = My.Resources.ResourceManager.GetString("str" & 101 + [imports])
-                For importcontents = 0 To 11
-                    ending([imports], importcontents) = Strings.Left(M, InStr(M, ",") - 1)
+                M = My.Resources.ResourceManager.GetString("str" & 101 + decl)
+                For position = 0 To 11
+                    ending(decl, position) = Strings.Left(M, InStr(M, ",") - 1)
                     M = Mid(M, InStr(M, ",") + 1)
-                Next importcontents
-            Next [imports]
+                Next position
+            Next decl
             'Compile endcodes
-            For [imports] = 0 To 7
+            For decl = 0 To 7
                 ' Same layout as the endings, with each value read by Val.
-                M = My.Resources.ResourceManager.GetString("str" & 109 + [imports])
-                For importcontents = 0 To 11
-                    endcode([imports], importcontents) = Val(Strings.Left(M, InStr(M, ",") - 1))
+                M = My.Resources.ResourceManager.GetString("str" & 109 + decl)
+                For position = 0 To 11
+                    endcode(decl, position) = Val(Strings.Left(M, InStr(M, ",") - 1))
                     M = Mid(M, InStr(M, ",") + 1)
-                Next importcontents
-            Next [imports]
+                Next position
+            Next decl
 
             loaded = True
             ' Len(fileN) - 4 drops the ".txt" extension, so "Demo List 1.txt" gives "DEMO LIST 1".
@@ -442,9 +438,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "You must load a noun list file before you can review items."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "You must load a noun list file before you can review items."
             MessageEs.ShowDialog()
             Exit Sub
         End If
@@ -463,19 +457,15 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "You must load a noun list file before you can view items."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "You must load a noun list file before you can view items."
             MessageEs.ShowDialog()
             Exit Sub
         End If
         CountTestWords() 'Count number of test words selected and set check on vocabselec
         If usererr Then Exit Sub
-        Dim tmpstr2 As String
         ' RTF fragment: \fs24 and \fs20 set the size in half-points, \b0 ends bold, and \f1 and
         ' \f0 select font table entries.
-        tmpstr2 = "\fs24 " & highheader & "\line \b0\f1 Vocabs :  " & vocabselec & "  & Paradigms\f0\fs20\line\line "
-        viewitemsrtf = tmpstr2 & ItemsSelected(1)
+        viewitemsrtf = "\fs24 " & highheader & "\line \b0\f1 Vocabs :  " & vocabselec & "  & Paradigms\f0\fs20\line\line " & ItemsSelected(1)
         ViewSelect.ShowDialog(Me)
     End Sub
     Private Function ItemsSelected(N As Short) As String
@@ -650,9 +640,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "You have not loaded a noun list file."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "You have not loaded a noun list file."
             MessageEs.ShowDialog(Me)
             Exit Sub
         End If
@@ -661,9 +649,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "You have not selected any declensions to be tested on."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "You have not selected any declensions to be tested on."
             MessageEs.ShowDialog(Me)
             Exit Sub
         End If
@@ -678,9 +664,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "You have not selected sufficient cases to be tested on."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "You have not selected sufficient cases to be tested on."
             MessageEs.ShowDialog(Me)
             Exit Sub
         End If
@@ -691,9 +675,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "For an 'Identify case from list' test you must select 'Both' Singular and Plural and you may omit only the Vocative case."
-            MessageE.UserMInfo.Text = tmpstr
+            MessageE.UserMInfo.Text = "For an 'Identify case from list' test you must select 'Both' Singular and Plural and you may omit only the Vocative case."
             MessageE.ShowDialog(Me)
             Exit Sub
         End If
@@ -702,9 +684,7 @@ Friend Class SetUp
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
             End If
-            Dim tmpstr As String
-            tmpstr = "You may not have a timed test with an unlimited number of questions."
-            MessageEs.UserMInfo.Text = tmpstr
+            MessageEs.UserMInfo.Text = "You may not have a timed test with an unlimited number of questions."
             MessageEs.ShowDialog(Me)
             Exit Sub
         End If
@@ -716,9 +696,7 @@ Friend Class SetUp
                     My.Computer.Audio.Stop()
                     My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
                 End If
-                Dim tmpstr As String
-                tmpstr = "You have not entered your name."
-                MessageEs.UserMInfo.Text = tmpstr
+                MessageEs.UserMInfo.Text = "You have not entered your name."
                 MessageEs.ShowDialog(Me)
                 UserName3.Text = "" : UserName3.Focus()
                 Exit Sub
@@ -760,9 +738,7 @@ Friend Class SetUp
                     My.Computer.Audio.Stop()
                     My.Computer.Audio.Play(My.Resources.SOUNDS_BOING01, AudioPlayMode.Background)
                 End If
-                Dim tmpstr As String
-                tmpstr = "You must load a noun list file before you can view high scores."
-                MessageEs.UserMInfo.Text = tmpstr
+                MessageEs.UserMInfo.Text = "You must load a noun list file before you can view high scores."
                 MessageEs.ShowDialog(Me)
             Else
                 HighScore.Show()
@@ -841,7 +817,7 @@ Friend Class SetUp
     ''' </summary>
     Private Sub ChkVocSel()
         'Marks the noun lists selected in VocabSel with vocsize(list, 1) = 1
-        Dim insel, selec1, Y As String, selec, s0, NVW, szi, enddash As Short
+        Dim insel, selec1, Y As String, selec, s0, after, first, enddash As Short
         Dim M As Short
 
         For M = 0 To 100
@@ -883,7 +859,7 @@ Friend Class SetUp
         If Strings.Left(insel, 1) = "," Or Strings.Left(insel, 1) = "-" Then usererr = True : Exit Sub
 
         Do
-            NVW = InStr(insel, ",") : selec1 = insel : If NVW > 0 Then selec1 = Strings.Left(insel, NVW - 1) : insel = Mid(insel, NVW + 1)
+            after = InStr(insel, ",") : selec1 = insel : If after > 0 Then selec1 = Strings.Left(insel, after - 1) : insel = Mid(insel, after + 1)
             selec = Val(selec1) : s0 = selec
             enddash = InStr(selec1, "-")
             If enddash > 0 Then
@@ -900,7 +876,7 @@ Friend Class SetUp
                     vocsize(M, 1) = 1
                 Next M
             End If
-        Loop While NVW <> 0
+        Loop While after <> 0
         If usererr Then Exit Sub
         For M = 1 To 100
             If vocsize(M, 0) = 0 Then vocsize(M, 1) = 0
@@ -909,25 +885,25 @@ Friend Class SetUp
 
         ' Rebuilds the selection in compact form: each run of consecutive marked lists becomes
         ' "a-b" and a single list stands alone. Marks on 3, 4, 5 and 8 give "3-5,8".
-        szi = -1 : NVW = -1
+        first = -1 : after = -1
         Do
-            szi = NVW
+            first = after
             Do
-                szi += 1
-            Loop Until (vocsize(szi, 1) = 1 And vocsize(szi, 0) > 0) Or szi = 100
-            If vocsize(szi, 1) = 1 And vocsize(szi, 0) > 0 Then vocabselec &= Trim(Str(szi))
-            If szi < 100 Then
-                NVW = szi
+                first += 1
+            Loop Until (vocsize(first, 1) = 1 And vocsize(first, 0) > 0) Or first = 100
+            If vocsize(first, 1) = 1 And vocsize(first, 0) > 0 Then vocabselec &= Trim(Str(first))
+            If first < 100 Then
+                after = first
                 Do
-                    NVW += 1
-                Loop Until vocsize(NVW, 1) = 0 Or NVW = 100
-                If vocsize(NVW, 1) = 0 Then
-                    If NVW = (szi + 1) Then vocabselec &= "," Else vocabselec &= "-" & Trim(Str(NVW - 1)) & ","
+                    after += 1
+                Loop Until vocsize(after, 1) = 0 Or after = 100
+                If vocsize(after, 1) = 0 Then
+                    If after = (first + 1) Then vocabselec &= "," Else vocabselec &= "-" & Trim(Str(after - 1)) & ","
                 Else
                     vocabselec &= "-100,"
                 End If
             End If
-        Loop While szi <> 100 And NVW <> 100
+        Loop While first <> 100 And after <> 100
         If Strings.Right(vocabselec, 1) = "," Then vocabselec = Strings.Left(vocabselec, Len(vocabselec) - 1)
         VocabSel.Text = vocabselec
     End Sub
