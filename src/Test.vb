@@ -234,7 +234,6 @@ Friend Class Test
 
     Private Sub Test_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = e.KeyCode
-        Dim Shift As Short = e.KeyData \ &H10000
 
         If KeyCode = System.Windows.Forms.Keys.Enter Then
             OK_Click(OK, New System.EventArgs())

@@ -294,19 +294,9 @@ Friend Class TestAll
     End Sub
 
     Private Sub TestAll_KeyDown(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim KeyCode As Integer = eventArgs.KeyCode
-        ' This moves the modifier bits down, so Shift is 1, Control 2 and Alt 4.
-        Dim Shift As Integer = eventArgs.KeyData \ &H10000
-
-        Dim intKey As Short
-        Dim intShift As Short
-
-        intKey = CShort(KeyCode)
-        intShift = CShort(Shift)
-
         ' F1 is picked up by HelpProvider object
 
-        Select Case intKey
+        Select Case eventArgs.KeyCode
             Case System.Windows.Forms.Keys.Enter
                 Call OK_Click(OK, New System.EventArgs)
                 ' KeyPreview lets the form see Enter first. Suppressing it keeps the focused

@@ -134,10 +134,9 @@ Friend Class TestMC
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BUZZNEGATIVE, AudioPlayMode.WaitToComplete)
             End If
-            Dim stringvar As String = _
+            MessageW.UserMInfo.Text = _
             "You have already answered this question." & vbCr & _
             "For a new question, click on the yellow panel above the 5 light blue answer panels."
-            MessageW.UserMInfo.Text = CStr(stringvar)
             ReleaseCapture()
             MessageW.ShowDialog(Me)
         Else
@@ -146,7 +145,7 @@ Friend Class TestMC
             '
             ' the right answer is always shown in green.
             '
-            CType(Me.Controls.Find("_AnsMC_" & rightans, True)(0), System.Windows.Forms.Control).BackColor = Color.FromArgb(0, 192, 0)
+            Me.Controls.Find("_AnsMC_" & rightans, True)(0).BackColor = Color.FromArgb(0, 192, 0)
             '
             ' a wrong choice is made red.
             '
@@ -161,7 +160,7 @@ Friend Class TestMC
                     My.Computer.Audio.Stop()
                     My.Computer.Audio.Play(My.Resources.SOUNDS_BUZZ02, AudioPlayMode.WaitToComplete)
                 End If
-                CType(Me.Controls.Find("_AnsMC_" & t, True)(0), System.Windows.Forms.Control).BackColor = Color.FromArgb(255, 159, 159)
+                Me.Controls.Find("_AnsMC_" & t, True)(0).BackColor = Color.FromArgb(255, 159, 159)
             End If
             If rightans = 4 Then
                 answer(4) = ""
@@ -210,10 +209,9 @@ Friend Class TestMC
                 My.Computer.Audio.Stop()
                 My.Computer.Audio.Play(My.Resources.SOUNDS_BUZZNEGATIVE, AudioPlayMode.WaitToComplete)
             End If
-            Dim stringvar As String = _
+            MessageW.UserMInfo.Text = _
             "You may not select a new question until you have answered the current one." & vbCr & _
             "To answer, click on one of the 5 light blue panels below the yellow question panel."
-            MessageW.UserMInfo.Text = CStr(stringvar)
             ReleaseCapture()
             MessageW.ShowDialog(Me)
         Else
@@ -289,7 +287,6 @@ Friend Class TestMC
 
     Private Sub TestMC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Dim KeyCode As Short = e.KeyCode
-        Dim Shift As Short = e.KeyData \ &H10000
 
         If KeyCode = Keys.F3 Then
             ToggleMidi()
