@@ -2,7 +2,7 @@
 Public Class Jobs
 
     <Fact>
-    Public Sub J1_StartShowsSetUpAsTheDemoWithTheDaysLeft()
+    Public Sub StartShowsSetUpAsTheDemoWithTheDaysLeft()
         Run(Sub()
                 Start()
                 Assert.Equal(0, userstatus)
@@ -14,7 +14,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J1_AnExpiredTrialIsRefused()
+    Public Sub AnExpiredTrialIsRefused()
         Dim exe As String = GetType(CheckLicence).Assembly.Location
         Dim built As Date = File.GetLastWriteTime(exe)
         File.SetLastWriteTime(exe, Today.AddDays(-31))
@@ -29,7 +29,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J2_LoadNounFileLoadsTheDemoListUpToItsLimit()
+    Public Sub LoadNounFileLoadsTheDemoListUpToItsLimit()
         Run(Sub()
                 Start()
                 Dialogs.Clear()
@@ -44,7 +44,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J2_BehindTheLicenceAFilePickedInTheDialogLoadsWithItsOwnScoreFiles()
+    Public Sub BehindTheLicenceAFilePickedInTheDialogLoadsWithItsOwnScoreFiles()
         Dim picked As String = Path.Combine(ProgramDir, "Vocabs", "Picked.txt")
         File.WriteAllLines(picked, New String() {"* Latin Noun Master Data File", "#4 Four", "puell,,0,4", "domin,,1,4", "rex,reg,3,4", "bell,,2,4", "grad,,5,4", "corn,,6,4", "r,,7,4"})
         Try
@@ -65,7 +65,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J3_NounListsAreCheckedRewrittenAndPicked()
+    Public Sub NounListsAreCheckedRewrittenAndPicked()
         Run(Sub()
                 Start()
                 userstatus = 1
@@ -98,7 +98,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J4_StartTestRefusesWhatCannotBeTested()
+    Public Sub StartTestRefusesWhatCannotBeTested()
         Run(Sub()
                 Start()
                 Dim refusal = Function(setting As Action) As String
@@ -143,7 +143,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J5_ViewSelectionListsTheItemsOfTheChosenLists()
+    Public Sub ViewSelectionListsTheItemsOfTheChosenLists()
         Run(Sub()
                 Start()
                 userstatus = 1
@@ -163,7 +163,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J6_ReviewSelectionShowsEveryFormOfEachItem()
+    Public Sub ReviewSelectionShowsEveryFormOfEachItem()
         Run(Sub()
                 Start()
                 Press(Forms.SetUp, "LoadFile")
@@ -177,7 +177,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J7_TheHelpButtonsOpenAndCloseTheirWindows()
+    Public Sub TheHelpButtonsOpenAndCloseTheirWindows()
         Run(Sub()
                 Start()
                 Press(Forms.SetUp, "HelpCase")
@@ -194,7 +194,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J8_IdentifyCaseFromListScoresRightAndWrong()
+    Public Sub IdentifyCaseFromListScoresRightAndWrong()
         Run(Sub()
                 Dim mc As Form = BeginTest(0)
                 Assert.Equal("None of these", AllText(mc.Controls.Find("_AnsMC_4", True)(0)).Trim())
@@ -214,7 +214,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J9_TypeCaseChecksTheTypedForm()
+    Public Sub TypeCaseChecksTheTypedForm()
         Run(Sub()
                 Dim t As LatinNoun.Test = BeginTest(1)
                 Dim right As String = StripRTFcodes(answer(0))
@@ -234,7 +234,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J10_IdentifyPossibleCaseWantsEveryCaseTicked()
+    Public Sub IdentifyPossibleCaseWantsEveryCaseTicked()
         Run(Sub()
                 Dim t As LatinNoun.TestAll = BeginTest(2)
                 For i = 0 To 11
@@ -252,7 +252,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J11_ATimedTestEndsWhenTheTimeRunsOut()
+    Public Sub ATimedTestEndsWhenTheTimeRunsOut()
         Run(Sub()
                 Dim mc As LatinNoun.TestMC = BeginTest(0, "_TimeSel_1")
                 Assert.Equal("80", mc.TimeLeft2.Text)
@@ -268,7 +268,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J12_EndOffersContinueSetupAndQuit()
+    Public Sub EndOffersContinueSetupAndQuit()
         Run(Sub()
                 Dim mc As Form = BeginTest(0)
                 Press(mc, "_AnsMC_0")
@@ -285,7 +285,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J13_AGoodFinishedTestEntersBothScoreTables()
+    Public Sub AGoodFinishedTestEntersBothScoreTables()
         Run(Sub()
                 Start()
                 File.Delete(Path.Combine(ProgramDir, "HiScores", "H1_Demo List 1.txt"))
@@ -311,7 +311,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J14_ClearingAScoreTableAsksFirst()
+    Public Sub ClearingAScoreTableAsksFirst()
         Run(Sub()
                 Start()
                 Press(Forms.SetUp, "LoadFile")
@@ -338,7 +338,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J15_PrintingAScoreTableDrawsItsPages()
+    Public Sub PrintingAScoreTableDrawsItsPages()
         Run(Sub()
                 Start()
                 Press(Forms.SetUp, "LoadFile")
@@ -369,7 +369,7 @@ Public Class Jobs
     End Function
 
     <Fact>
-    Public Sub J16_MusicPlaysWithTheTestsAndAgainAfterItsEndPoint()
+    Public Sub MusicPlaysWithTheTestsAndAgainAfterItsEndPoint()
         Dim points As String = Path.Combine(ProgramDir, "Files", "Midi", "midi00.txt")
         File.WriteAllLines(points, New String() {"100", "400"})
         Try
@@ -405,7 +405,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J17_HighlightEndingsColoursTheEndings()
+    Public Sub HighlightEndingsColoursTheEndings()
         Run(Sub()
                 Start()
                 Press(Forms.SetUp, "LoadFile")
@@ -419,7 +419,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J18_AboutShowsTheTimeLimit()
+    Public Sub AboutShowsTheTimeLimit()
         Run(Sub()
                 Start()
                 Dialogs.Clear()
@@ -430,7 +430,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J19_FullVersionInformationIsShown()
+    Public Sub FullVersionInformationIsShown()
         Run(Sub()
                 Start()
                 Dialogs.Clear()
@@ -441,7 +441,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J20_EachWindowsHelpTopicIsInTheHelpFileBesideTheProgram()
+    Public Sub EachWindowsHelpTopicIsInTheHelpFileBesideTheProgram()
         Run(Sub()
                 For n As Short = -1 To 2
                     Dim f As Form = Forms.SetUp
@@ -459,7 +459,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J21_QuitAsksAndQuitsOnlyOnYes()
+    Public Sub QuitAsksAndQuitsOnlyOnYes()
         Run(Sub()
                 Start()
                 Dialogs.Clear()
@@ -473,7 +473,7 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub J22_TheNetworkVersionReadsItsFilesAndAsksForThePassword()
+    Public Sub TheNetworkVersionReadsItsFilesAndAsksForThePassword()
         Dim files As String = Path.Combine(ProgramDir, "Files")
         File.WriteAllLines(Path.Combine(files, "Password.txt"), New String() {"ten", "twofifty"})
         File.WriteAllLines(Path.Combine(files, "NameFormat.txt"), New String() {"L"})
