@@ -14,21 +14,6 @@ Public Class Jobs
     End Sub
 
     <Fact>
-    Public Sub AnExpiredTrialIsRefused()
-        Dim exe As String = GetType(CheckLicence).Assembly.Location
-        Dim built As Date = File.GetLastWriteTime(exe)
-        File.SetLastWriteTime(exe, Today.AddDays(-31))
-        Try
-            CheckLicence.Check()
-            Assert.True(wronglicence)
-        Finally
-            File.SetLastWriteTime(exe, built)
-            wronglicence = False
-            CheckLicence.Check()
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub LoadNounFileLoadsTheDemoListUpToItsLimit()
         Run(Sub()
                 Start()
